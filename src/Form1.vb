@@ -168,11 +168,11 @@ Public Class Form1
         ZhouPa = 0.272 * Qm * H / η * Sm
         ' The safety factor scales the shaft power, for example 38.76 × 1.15 = 44.574 kW.
         DJPa = ZhouPa * DJXS
-        ' MotorModel picks its band from this box, not from DJPa, so the band comes from the
-        ' one-decimal text. 44.574 becomes "44.6" and 45.04 becomes "45.0", and both list the
-        ' 37–45 models. Values below 1 show without a leading zero, such as ".8", which Val still
-        ' reads as 0.8.
-        txtInputPa.Text = Format$(DJPa, "#.0")
+        ' MotorModel picks its band from this box, not from DJPa, so the one-decimal text is
+        ' rounded up, past float noise, and never falls below DJPa: 44.574 becomes "44.6" and
+        ' 45.04 becomes "45.1", which lists the 55 kW models. Values below 1 show without a
+        ' leading zero, such as ".8", which Val still reads as 0.8.
+        txtInputPa.Text = Format$(Math.Ceiling(Math.Round(DJPa * 10, 9)) / 10, "#.0")
 
         ' MotorModel returns nothing and leaves its list in DJxuanze, so it must run after
         ' txtInputPa is set and before DJxuanze is read below.
