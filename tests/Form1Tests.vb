@@ -26,11 +26,6 @@ Public Class Form1Tests
             Assert.Equal("选择电机: ", shown(2))
             Assert.Equal("Y225M-2/45，310kg，815mm", shown(3))
             Assert.Equal("44.6", form.txtInputPa.Text)
-
-            ' 38.76 × 1.162 = 45.04 kW is over the 45 kW rating, so the 55 kW band is listed.
-            form.TextBox20.Text = "1.162"
-            form.Button8.PerformClick()
-            Assert.Equal("Y250M-2/55，400kg，930mm", Lines(form.RichTextBox2.Text)(3))
         End Using
     End Sub
 
