@@ -182,7 +182,7 @@ Public Class Form1
         ' starts with vbCrLf, so the models begin on the line after "选择电机: ". When no band
         ' matches, DJxuanze is empty and only the two power lines show, and only after the modal
         ' message box has been closed.
-        Me.RichTextBox2.Text = "泵轴功率:Pa ＝" & Format$(ZhouPa, "#.0") & "(kw)  ★ " & vbCrLf & "必须功率:Par =" & Format$(DJPa, "#.0") & "(kw)  ★" & vbCrLf + "选择电机: " & DJxuanze + ""
+        Me.RichTextBox2.Text = "泵轴功率:Pa ＝" & Format$(ZhouPa, "#.0") & "(kw)  ★ " & vbCrLf & "必须功率:Par =" & Format$(DJPa, "#.0") & "(kw)  ★" & vbCrLf & "选择电机: " & DJxuanze
     End Sub
 
     ''' <summary>
@@ -194,6 +194,6 @@ Public Class Form1
         Call MotorModel()
         ' Only the model list is shown here, and any power lines from an earlier calculation are
         ' replaced.
-        Me.RichTextBox2.Text = "电机: " & DJxuanze + ""
+        Me.RichTextBox2.Text = "电机: " & DJxuanze
     End Sub
 End Class
