@@ -189,7 +189,7 @@ Public Class Form1
     ''' This queries straight from the typed power with no calculation. The box may still hold the
     ''' rating written by the last calculation.
     ''' </summary>
-    Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         '查询电机电机
         Call MotorModel()
         ' Only the model list is shown here, and any power lines from an earlier calculation are
